@@ -12,13 +12,9 @@ Module Module1
         Dim Note As String = ""
         Dim TempNumber As Integer = 0
 
-        ' Only one octave is subtracted, so 12 to 23 map to 0 to 11 (14 gives D). Values of 24 or
-        ' more, and negatives, match no case and return the empty string.
-        If Number > 11 Then
-            TempNumber = Number - 12
-        Else
-            TempNumber = Number
-        End If
+        ' Whole octaves are subtracted, so every non-negative number names its pitch class (14 gives
+        ' D, 24 gives C). Negatives match no case and return the empty string.
+        TempNumber = Number Mod 12
 
         Select Case TempNumber
             Case 0

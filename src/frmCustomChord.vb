@@ -9,20 +9,21 @@ Public Class frmCustomChord
 
     Private Sub cmdOk_Click(sender As Object, e As EventArgs) Handles cmdOk.Click
         ' When interval 1 is empty, the cascade has left every later box empty too, so the main
-        ' list keeps its previous contents.
+        ' list keeps its previous contents. Each interval counts from the root chosen in frmMain.
+        Dim tonica As Integer = frmMain.lstRoot.SelectedIndex
         If cmbInt1.Text <> "<vuoto>" Then
             frmMain.lstChordNotes.Items.Clear()
             ' cmbInt0 holds only "0", so the root is always the first note.
-            frmMain.lstChordNotes.Items.Add(NoteFromNumber(CInt(cmbInt0.Text), SharpFlatSelection))
-            frmMain.lstChordNotes.Items.Add(NoteFromNumber(CInt(cmbInt1.Text), SharpFlatSelection))
+            frmMain.lstChordNotes.Items.Add(NoteFromNumber(tonica + CInt(cmbInt0.Text), SharpFlatSelection))
+            frmMain.lstChordNotes.Items.Add(NoteFromNumber(tonica + CInt(cmbInt1.Text), SharpFlatSelection))
         End If
         ' A box can hold a number only if every earlier box does, so notes are added in rising
         ' order with no gaps.
-        If cmbInt2.Text <> "<vuoto>" Then frmMain.lstChordNotes.Items.Add(NoteFromNumber(CInt(cmbInt2.Text), SharpFlatSelection))
-        If cmbInt3.Text <> "<vuoto>" Then frmMain.lstChordNotes.Items.Add(NoteFromNumber(CInt(cmbInt3.Text), SharpFlatSelection))
-        If cmbInt4.Text <> "<vuoto>" Then frmMain.lstChordNotes.Items.Add(NoteFromNumber(CInt(cmbInt4.Text), SharpFlatSelection))
-        If cmbInt5.Text <> "<vuoto>" Then frmMain.lstChordNotes.Items.Add(NoteFromNumber(CInt(cmbInt5.Text), SharpFlatSelection))
-        If cmbInt6.Text <> "<vuoto>" Then frmMain.lstChordNotes.Items.Add(NoteFromNumber(CInt(cmbInt6.Text), SharpFlatSelection))
+        If cmbInt2.Text <> "<vuoto>" Then frmMain.lstChordNotes.Items.Add(NoteFromNumber(tonica + CInt(cmbInt2.Text), SharpFlatSelection))
+        If cmbInt3.Text <> "<vuoto>" Then frmMain.lstChordNotes.Items.Add(NoteFromNumber(tonica + CInt(cmbInt3.Text), SharpFlatSelection))
+        If cmbInt4.Text <> "<vuoto>" Then frmMain.lstChordNotes.Items.Add(NoteFromNumber(tonica + CInt(cmbInt4.Text), SharpFlatSelection))
+        If cmbInt5.Text <> "<vuoto>" Then frmMain.lstChordNotes.Items.Add(NoteFromNumber(tonica + CInt(cmbInt5.Text), SharpFlatSelection))
+        If cmbInt6.Text <> "<vuoto>" Then frmMain.lstChordNotes.Items.Add(NoteFromNumber(tonica + CInt(cmbInt6.Text), SharpFlatSelection))
         Me.Close()
     End Sub
 
