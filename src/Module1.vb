@@ -10,13 +10,10 @@ Module Module1
     Public Function NoteFromNumber(ByVal Number As Integer, SharpFlat As Boolean) As String
 
         Dim Note As String = ""
-        Dim TempNumber As Integer = 0
 
         ' Whole octaves are subtracted, so every non-negative number names its pitch class (14 gives
         ' D, 24 gives C). Negatives match no case and return the empty string.
-        TempNumber = Number Mod 12
-
-        Select Case TempNumber
+        Select Case Number Mod 12
             Case 0
                 Note = "C"
             Case 1
